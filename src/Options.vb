@@ -2,7 +2,7 @@ Imports ComponentFactory.Krypton.Toolkit
 Public Class Options
     Private Sub SettingsButton_Click(sender As System.Object, e As System.EventArgs) Handles SettingsButton.Click
         ' The dialog is modal, so this returns only after Options2 closes.
-        Options2.ShowDialog()
+        Set_Passkey.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -27,7 +27,7 @@ Public Class Options
     End Sub
 
     Private Sub Options3Button_Click(sender As System.Object, e As System.EventArgs) Handles Options3Button.Click
-        Options3.ShowDialog()
+        About.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -16,22 +16,22 @@ Public Class Set_Passkey
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
         If TextBox1.Text = My.Settings.password Then
             If TextBox2.Text = String.Empty Then
-                Enter_A_Password.ShowDialog()
+                set_key.ShowDialog()
                 Exit Sub
             Else
                 If TextBox2.Text = TextBox3.Text Then
-                    Confirm_Passkey_Done.ShowDialog()
+                    passkey_saved.ShowDialog()
                     My.Settings.password = TextBox3.Text
                     My.Settings.Save()
                     Me.Close()
                     Exit Sub
                 Else
-                    Confirm_Passkey_Close.ShowDialog()
+                    bad_passkey.ShowDialog()
                     Exit Sub
                 End If
             End If
         Else
-            Incorrect_10000.ShowDialog()
+            bad_passkey.ShowDialog()
             Exit Sub
         End If
     End Sub
