@@ -28,8 +28,8 @@ Partial Class Options
         Me.UnlockRadio2 = New System.Windows.Forms.RadioButton()
         Me.ProtectionLabel = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.OkButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.LockLabel = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.Options3Button = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.ThemesLabel = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.AboutButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.PaletteMode4Radio = New System.Windows.Forms.RadioButton()
         Me.PaletteMode3Radio = New System.Windows.Forms.RadioButton()
         Me.PaletteMode2Radio = New System.Windows.Forms.RadioButton()
@@ -40,8 +40,8 @@ Partial Class Options
         Me.OptionsGroup.SuspendLayout()
         CType(Me.ProtectionLabel, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.OkButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LockLabel, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Options3Button, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ThemesLabel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AboutButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SettingsButton, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -49,8 +49,8 @@ Partial Class Options
         '
         Me.MainPanel.Controls.Add(Me.OptionsGroup)
         Me.MainPanel.Controls.Add(Me.OkButton)
-        Me.MainPanel.Controls.Add(Me.LockLabel)
-        Me.MainPanel.Controls.Add(Me.Options3Button)
+        Me.MainPanel.Controls.Add(Me.ThemesLabel)
+        Me.MainPanel.Controls.Add(Me.AboutButton)
         Me.MainPanel.Controls.Add(Me.PaletteMode4Radio)
         Me.MainPanel.Controls.Add(Me.PaletteMode3Radio)
         Me.MainPanel.Controls.Add(Me.PaletteMode2Radio)
@@ -114,21 +114,21 @@ Partial Class Options
         Me.OkButton.TabIndex = 12
         Me.OkButton.Values.Text = "Bring Options"
         '
-        'LockLabel
+        'ThemesLabel
         '
-        Me.LockLabel.Location = New System.Drawing.Point(11, 81)
-        Me.LockLabel.Name = "KryptonLabel1"
-        Me.LockLabel.Size = New System.Drawing.Size(48, 20)
-        Me.LockLabel.TabIndex = 11
-        Me.LockLabel.Values.Text = "Themes:"
+        Me.ThemesLabel.Location = New System.Drawing.Point(11, 81)
+        Me.ThemesLabel.Name = "ThemesLabel"
+        Me.ThemesLabel.Size = New System.Drawing.Size(48, 20)
+        Me.ThemesLabel.TabIndex = 11
+        Me.ThemesLabel.Values.Text = "Themes:"
         '
-        'Options3Button
+        'AboutButton
         '
-        Me.Options3Button.Location = New System.Drawing.Point(108, 82)
-        Me.Options3Button.Name = "KryptonButton2"
-        Me.Options3Button.Size = New System.Drawing.Size(90, 25)
-        Me.Options3Button.TabIndex = 10
-        Me.Options3Button.Values.Text = "Save Changes"
+        Me.AboutButton.Location = New System.Drawing.Point(108, 82)
+        Me.AboutButton.Name = "AboutButton"
+        Me.AboutButton.Size = New System.Drawing.Size(90, 25)
+        Me.AboutButton.TabIndex = 10
+        Me.AboutButton.Values.Text = "Save Changes"
         '
         'PaletteMode4Radio
         '
@@ -196,8 +196,8 @@ Partial Class Options
         Me.OptionsGroup.PerformLayout()
         CType(Me.ProtectionLabel, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OkButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LockLabel, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Options3Button, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ThemesLabel, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AboutButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SettingsButton, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
@@ -208,8 +208,8 @@ Partial Class Options
     Friend WithEvents PaletteMode3Radio As System.Windows.Forms.RadioButton
     Friend WithEvents PaletteMode2Radio As System.Windows.Forms.RadioButton
     Friend WithEvents PaletteManager As ComponentFactory.Krypton.Toolkit.KryptonManager
-    Friend WithEvents Options3Button As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents LockLabel As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents AboutButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ThemesLabel As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents OkButton As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents UnlockRadio1 As System.Windows.Forms.RadioButton
     Friend WithEvents UnlockRadio2 As System.Windows.Forms.RadioButton

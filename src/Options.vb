@@ -26,7 +26,7 @@ Public Class Options
         Me.Close()
     End Sub
 
-    Private Sub Options3Button_Click(sender As System.Object, e As System.EventArgs) Handles Options3Button.Click
+    Private Sub AboutButton_Click(sender As System.Object, e As System.EventArgs) Handles AboutButton.Click
         About.ShowDialog()
     End Sub
 

@@ -45,7 +45,7 @@ Public Class OptionsTests
     Public Sub AboutShowsTheProgramAndItsVersion()
         Dim title As String = Nothing, text As String = Nothing, shown As Size, needed As Size
         Dim options = OpenOptions()
-        Drive(Sub() options.Options3Button.PerformClick(),
+        Drive(Sub() options.AboutButton.PerformClick(),
               Upon(Of About)(Sub(about)
                                  title = about.Text
                                  text = about.KryptonLabel1.Text
