@@ -30,9 +30,9 @@ Partial Class Options
         Me.OkButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.ThemesLabel = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.AboutButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.PaletteMode4Radio = New System.Windows.Forms.RadioButton()
-        Me.PaletteMode3Radio = New System.Windows.Forms.RadioButton()
-        Me.PaletteMode2Radio = New System.Windows.Forms.RadioButton()
+        Me.BlackRadio = New System.Windows.Forms.RadioButton()
+        Me.SilverRadio = New System.Windows.Forms.RadioButton()
+        Me.BlueRadio = New System.Windows.Forms.RadioButton()
         Me.SettingsButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.PaletteManager = New ComponentFactory.Krypton.Toolkit.KryptonManager(Me.components)
         CType(Me.MainPanel, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -51,9 +51,9 @@ Partial Class Options
         Me.MainPanel.Controls.Add(Me.OkButton)
         Me.MainPanel.Controls.Add(Me.ThemesLabel)
         Me.MainPanel.Controls.Add(Me.AboutButton)
-        Me.MainPanel.Controls.Add(Me.PaletteMode4Radio)
-        Me.MainPanel.Controls.Add(Me.PaletteMode3Radio)
-        Me.MainPanel.Controls.Add(Me.PaletteMode2Radio)
+        Me.MainPanel.Controls.Add(Me.BlackRadio)
+        Me.MainPanel.Controls.Add(Me.SilverRadio)
+        Me.MainPanel.Controls.Add(Me.BlueRadio)
         Me.MainPanel.Controls.Add(Me.SettingsButton)
         Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MainPanel.Location = New System.Drawing.Point(0, 0)
@@ -130,41 +130,41 @@ Partial Class Options
         Me.AboutButton.TabIndex = 10
         Me.AboutButton.Values.Text = "Save Changes"
         '
-        'PaletteMode4Radio
+        'BlackRadio
         '
-        Me.PaletteMode4Radio.AutoSize = True
-        Me.PaletteMode4Radio.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteMode4Radio.Location = New System.Drawing.Point(14, 152)
-        Me.PaletteMode4Radio.Name = "RadioButton3"
-        Me.PaletteMode4Radio.Size = New System.Drawing.Size(52, 17)
-        Me.PaletteMode4Radio.TabIndex = 9
-        Me.PaletteMode4Radio.TabStop = True
-        Me.PaletteMode4Radio.Text = "Black"
-        Me.PaletteMode4Radio.UseVisualStyleBackColor = False
+        Me.BlackRadio.AutoSize = True
+        Me.BlackRadio.BackColor = System.Drawing.Color.Transparent
+        Me.BlackRadio.Location = New System.Drawing.Point(14, 152)
+        Me.BlackRadio.Name = "BlackRadio"
+        Me.BlackRadio.Size = New System.Drawing.Size(52, 17)
+        Me.BlackRadio.TabIndex = 9
+        Me.BlackRadio.TabStop = True
+        Me.BlackRadio.Text = "Black"
+        Me.BlackRadio.UseVisualStyleBackColor = False
         '
-        'PaletteMode3Radio
+        'SilverRadio
         '
-        Me.PaletteMode3Radio.AutoSize = True
-        Me.PaletteMode3Radio.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteMode3Radio.Location = New System.Drawing.Point(14, 129)
-        Me.PaletteMode3Radio.Name = "RadioButton2"
-        Me.PaletteMode3Radio.Size = New System.Drawing.Size(51, 17)
-        Me.PaletteMode3Radio.TabIndex = 8
-        Me.PaletteMode3Radio.TabStop = True
-        Me.PaletteMode3Radio.Text = "Blue"
-        Me.PaletteMode3Radio.UseVisualStyleBackColor = False
+        Me.SilverRadio.AutoSize = True
+        Me.SilverRadio.BackColor = System.Drawing.Color.Transparent
+        Me.SilverRadio.Location = New System.Drawing.Point(14, 129)
+        Me.SilverRadio.Name = "SilverRadio"
+        Me.SilverRadio.Size = New System.Drawing.Size(51, 17)
+        Me.SilverRadio.TabIndex = 8
+        Me.SilverRadio.TabStop = True
+        Me.SilverRadio.Text = "Blue"
+        Me.SilverRadio.UseVisualStyleBackColor = False
         '
-        'PaletteMode2Radio
+        'BlueRadio
         '
-        Me.PaletteMode2Radio.AutoSize = True
-        Me.PaletteMode2Radio.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteMode2Radio.Location = New System.Drawing.Point(14, 106)
-        Me.PaletteMode2Radio.Name = "RadioButton1"
-        Me.PaletteMode2Radio.Size = New System.Drawing.Size(46, 17)
-        Me.PaletteMode2Radio.TabIndex = 7
-        Me.PaletteMode2Radio.TabStop = True
-        Me.PaletteMode2Radio.Text = "Blue"
-        Me.PaletteMode2Radio.UseVisualStyleBackColor = False
+        Me.BlueRadio.AutoSize = True
+        Me.BlueRadio.BackColor = System.Drawing.Color.Transparent
+        Me.BlueRadio.Location = New System.Drawing.Point(14, 106)
+        Me.BlueRadio.Name = "BlueRadio"
+        Me.BlueRadio.Size = New System.Drawing.Size(46, 17)
+        Me.BlueRadio.TabIndex = 7
+        Me.BlueRadio.TabStop = True
+        Me.BlueRadio.Text = "Blue"
+        Me.BlueRadio.UseVisualStyleBackColor = False
         '
         'SettingsButton
         '
@@ -204,9 +204,9 @@ Partial Class Options
     End Sub
     Friend WithEvents MainPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents SettingsButton As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents PaletteMode4Radio As System.Windows.Forms.RadioButton
-    Friend WithEvents PaletteMode3Radio As System.Windows.Forms.RadioButton
-    Friend WithEvents PaletteMode2Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents BlackRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SilverRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents BlueRadio As System.Windows.Forms.RadioButton
     Friend WithEvents PaletteManager As ComponentFactory.Krypton.Toolkit.KryptonManager
     Friend WithEvents AboutButton As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents ThemesLabel As ComponentFactory.Krypton.Toolkit.KryptonLabel

@@ -9,16 +9,16 @@ Public Class Options
     ''' CheckedChanged also fires when a radio is unchecked. GlobalPaletteMode restyles every
     ''' Krypton control in the application, not just this form.
     ''' </summary>
-    Private Sub PaletteMode3Radio_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles PaletteMode3Radio.CheckedChanged
+    Private Sub SilverRadio_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles SilverRadio.CheckedChanged
         Me.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2007Silver
     End Sub
 
-    Private Sub PaletteMode4Radio_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles PaletteMode4Radio.CheckedChanged
+    Private Sub BlackRadio_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles BlackRadio.CheckedChanged
         'Black
         Me.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2007Black
     End Sub
 
-    Private Sub PaletteMode2Radio_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles PaletteMode2Radio.CheckedChanged
+    Private Sub BlueRadio_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles BlueRadio.CheckedChanged
         Me.PaletteManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2007Blue
     End Sub
 
@@ -35,11 +35,11 @@ Public Class Options
     ''' keeps its old value.
     ''' </summary>
     Private Sub OkButton_Click(sender As System.Object, e As System.EventArgs) Handles OkButton.Click
-        If PaletteMode2Radio.Checked = True Then
+        If BlueRadio.Checked = True Then
             My.Settings.theme = "normal"
-        ElseIf PaletteMode3Radio.Checked = True Then
+        ElseIf SilverRadio.Checked = True Then
             My.Settings.theme = "project"
-        ElseIf PaletteMode4Radio.Checked = True Then
+        ElseIf BlackRadio.Checked = True Then
             My.Settings.theme = "office2010"
         End If
 

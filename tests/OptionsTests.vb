@@ -9,7 +9,7 @@ Public Class OptionsTests
         Dim other As New bad_passkey()
         other.Show()
         Dim colours As New HashSet(Of Color)
-        For Each radio In {options.PaletteMode2Radio, options.PaletteMode3Radio, options.PaletteMode4Radio}
+        For Each radio In {options.BlueRadio, options.SilverRadio, options.BlackRadio}
             radio.PerformClick()
             Assert.True(radio.Checked)
             Assert.Equal(options.MainPanel.BackColor, other.KryptonPanel1.BackColor)
@@ -22,7 +22,7 @@ Public Class OptionsTests
     Public Sub OkSavesTheCheckedChoicesAndKeepsThoseOfAnEmptyGroup()
         Dim settings = Global.TorneTix.My.MySettings.Default
         Dim options = OpenOptions()
-        options.PaletteMode3Radio.PerformClick()
+        options.SilverRadio.PerformClick()
         options.UnlockRadio1.PerformClick()
         options.OkButton.PerformClick()
         Assert.False(options.Visible)
@@ -30,7 +30,7 @@ Public Class OptionsTests
         Assert.Equal({"project", "witherr"}, {settings.theme, settings.unlock})
 
         options = OpenOptions()
-        options.PaletteMode4Radio.PerformClick()
+        options.BlackRadio.PerformClick()
         options.UnlockRadio2.PerformClick()
         options.OkButton.PerformClick()
         settings.Reload()
