@@ -57,7 +57,7 @@ Partial Class Options
         Me.MainPanel.Controls.Add(Me.SettingsButton)
         Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MainPanel.Location = New System.Drawing.Point(0, 0)
-        Me.MainPanel.Name = "KryptonPanel1"
+        Me.MainPanel.Name = "MainPanel"
         Me.MainPanel.PanelBackStyle = CType(21, ComponentFactory.Krypton.Toolkit.PaletteBackStyle)
         Me.MainPanel.Size = New System.Drawing.Size(210, 178)
         Me.MainPanel.TabIndex = 0
@@ -69,7 +69,7 @@ Partial Class Options
         Me.OptionsGroup.Controls.Add(Me.UnlockRadio2)
         Me.OptionsGroup.Controls.Add(Me.ProtectionLabel)
         Me.OptionsGroup.Location = New System.Drawing.Point(5, 0)
-        Me.OptionsGroup.Name = "GroupBox1"
+        Me.OptionsGroup.Name = "OptionsGroup"
         Me.OptionsGroup.Size = New System.Drawing.Size(200, 75)
         Me.OptionsGroup.TabIndex = 16
         Me.OptionsGroup.TabStop = False
@@ -79,7 +79,7 @@ Partial Class Options
         Me.UnlockRadio1.AutoSize = True
         Me.UnlockRadio1.BackColor = System.Drawing.Color.Transparent
         Me.UnlockRadio1.Location = New System.Drawing.Point(19, 31)
-        Me.UnlockRadio1.Name = "RadioButton4"
+        Me.UnlockRadio1.Name = "UnlockRadio1"
         Me.UnlockRadio1.Size = New System.Drawing.Size(161, 17)
         Me.UnlockRadio1.TabIndex = 13
         Me.UnlockRadio1.TabStop = True
@@ -91,7 +91,7 @@ Partial Class Options
         Me.UnlockRadio2.AutoSize = True
         Me.UnlockRadio2.BackColor = System.Drawing.Color.Transparent
         Me.UnlockRadio2.Location = New System.Drawing.Point(19, 52)
-        Me.UnlockRadio2.Name = "RadioButton5"
+        Me.UnlockRadio2.Name = "UnlockRadio2"
         Me.UnlockRadio2.Size = New System.Drawing.Size(134, 17)
         Me.UnlockRadio2.TabIndex = 14
         Me.UnlockRadio2.TabStop = True
@@ -101,7 +101,7 @@ Partial Class Options
         'ProtectionLabel
         '
         Me.ProtectionLabel.Location = New System.Drawing.Point(9, 11)
-        Me.ProtectionLabel.Name = "KryptonLabel2"
+        Me.ProtectionLabel.Name = "ProtectionLabel"
         Me.ProtectionLabel.Size = New System.Drawing.Size(199, 20)
         Me.ProtectionLabel.TabIndex = 15
         Me.ProtectionLabel.Values.Text = "Unlock Protection:"
@@ -109,7 +109,7 @@ Partial Class Options
         'OkButton
         '
         Me.OkButton.Location = New System.Drawing.Point(108, 144)
-        Me.OkButton.Name = "KryptonButton3"
+        Me.OkButton.Name = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(90, 25)
         Me.OkButton.TabIndex = 12
         Me.OkButton.Values.Text = "Bring Options"
@@ -169,7 +169,7 @@ Partial Class Options
         'SettingsButton
         '
         Me.SettingsButton.Location = New System.Drawing.Point(108, 113)
-        Me.SettingsButton.Name = "KryptonButton1"
+        Me.SettingsButton.Name = "SettingsButton"
         Me.SettingsButton.Size = New System.Drawing.Size(90, 25)
         Me.SettingsButton.TabIndex = 6
         Me.SettingsButton.Values.Text = "Preview Theme"

@@ -43,7 +43,7 @@ Partial Class passkey_saved
         'OkButton
         '
         Me.OkButton.Location = New System.Drawing.Point(24, 44)
-        Me.OkButton.Name = "KryptonButton1"
+        Me.OkButton.Name = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(90, 25)
         Me.OkButton.TabIndex = 1
         Me.OkButton.Values.Text = "Okay"

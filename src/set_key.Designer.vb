@@ -45,7 +45,7 @@ Partial Class set_key
         'PromptLabel
         '
         Me.PromptLabel.Location = New System.Drawing.Point(17, 31)
-        Me.PromptLabel.Name = "KryptonLabel2"
+        Me.PromptLabel.Name = "PromptLabel"
         Me.PromptLabel.Size = New System.Drawing.Size(281, 20)
         Me.PromptLabel.TabIndex = 2
         Me.PromptLabel.Values.Text = "Set the pass key for this computer, hit enter to finish:"
@@ -53,7 +53,7 @@ Partial Class set_key
         'TitleLabel
         '
         Me.TitleLabel.Location = New System.Drawing.Point(78, 16)
-        Me.TitleLabel.Name = "KryptonLabel1"
+        Me.TitleLabel.Name = "TitleLabel"
         Me.TitleLabel.Size = New System.Drawing.Size(147, 20)
         Me.TitleLabel.TabIndex = 1
         Me.TitleLabel.Values.Text = "No pass key set yet:"
