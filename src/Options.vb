@@ -1,7 +1,7 @@
 Imports ComponentFactory.Krypton.Toolkit
 Public Class Options
     Private Sub SettingsButton_Click(sender As System.Object, e As System.EventArgs) Handles SettingsButton.Click
-        ' The dialog is modal, so this returns only after Options2 closes.
+        ' The dialog is modal, so this returns only after Set_Passkey closes.
         Set_Passkey.ShowDialog()
     End Sub
 
